@@ -534,7 +534,7 @@ Partial Class Form1
 		Me.B100.ForeColor = System.Drawing.Color.Gray
 		Me.B100.Location = New System.Drawing.Point(350, 197)
 		Me.B100.Name = "B100"
-		Me.B100.Size = New System.Drawing.Size(20, 16)
+		Me.B100.Size = New System.Drawing.Size(20, 19)
 		Me.B100.TabIndex = 37
 		Me.B100.Text = "0"
 		'
@@ -545,7 +545,7 @@ Partial Class Form1
 		Me.B101.ForeColor = System.Drawing.Color.Gray
 		Me.B101.Location = New System.Drawing.Point(370, 197)
 		Me.B101.Name = "B101"
-		Me.B101.Size = New System.Drawing.Size(20, 16)
+		Me.B101.Size = New System.Drawing.Size(20, 19)
 		Me.B101.TabIndex = 38
 		Me.B101.Text = "0"
 		'
@@ -556,7 +556,7 @@ Partial Class Form1
 		Me.B102.ForeColor = System.Drawing.Color.Gray
 		Me.B102.Location = New System.Drawing.Point(390, 197)
 		Me.B102.Name = "B102"
-		Me.B102.Size = New System.Drawing.Size(20, 16)
+		Me.B102.Size = New System.Drawing.Size(20, 19)
 		Me.B102.TabIndex = 39
 		Me.B102.Text = "0"
 		'
@@ -567,7 +567,7 @@ Partial Class Form1
 		Me.B103.ForeColor = System.Drawing.Color.Gray
 		Me.B103.Location = New System.Drawing.Point(410, 197)
 		Me.B103.Name = "B103"
-		Me.B103.Size = New System.Drawing.Size(20, 16)
+		Me.B103.Size = New System.Drawing.Size(20, 19)
 		Me.B103.TabIndex = 40
 		Me.B103.Text = "0"
 		'
@@ -578,7 +578,7 @@ Partial Class Form1
 		Me.B104.ForeColor = System.Drawing.Color.Gray
 		Me.B104.Location = New System.Drawing.Point(430, 197)
 		Me.B104.Name = "B104"
-		Me.B104.Size = New System.Drawing.Size(20, 16)
+		Me.B104.Size = New System.Drawing.Size(20, 19)
 		Me.B104.TabIndex = 41
 		Me.B104.Text = "0"
 		'
@@ -589,7 +589,7 @@ Partial Class Form1
 		Me.B105.ForeColor = System.Drawing.Color.Gray
 		Me.B105.Location = New System.Drawing.Point(450, 197)
 		Me.B105.Name = "B105"
-		Me.B105.Size = New System.Drawing.Size(20, 16)
+		Me.B105.Size = New System.Drawing.Size(20, 19)
 		Me.B105.TabIndex = 42
 		Me.B105.Text = "0"
 		'
@@ -600,7 +600,7 @@ Partial Class Form1
 		Me.B106.ForeColor = System.Drawing.Color.Gray
 		Me.B106.Location = New System.Drawing.Point(470, 197)
 		Me.B106.Name = "B106"
-		Me.B106.Size = New System.Drawing.Size(20, 16)
+		Me.B106.Size = New System.Drawing.Size(20, 19)
 		Me.B106.TabIndex = 43
 		Me.B106.Text = "0"
 		'
@@ -611,7 +611,7 @@ Partial Class Form1
 		Me.B107.ForeColor = System.Drawing.Color.Gray
 		Me.B107.Location = New System.Drawing.Point(490, 197)
 		Me.B107.Name = "B107"
-		Me.B107.Size = New System.Drawing.Size(20, 16)
+		Me.B107.Size = New System.Drawing.Size(20, 19)
 		Me.B107.TabIndex = 44
 		Me.B107.Text = "0"
 		'
@@ -622,7 +622,7 @@ Partial Class Form1
 		Me.B117.ForeColor = System.Drawing.Color.Gray
 		Me.B117.Location = New System.Drawing.Point(490, 217)
 		Me.B117.Name = "B117"
-		Me.B117.Size = New System.Drawing.Size(20, 16)
+		Me.B117.Size = New System.Drawing.Size(20, 19)
 		Me.B117.TabIndex = 52
 		Me.B117.Text = "0"
 		'
@@ -633,7 +633,7 @@ Partial Class Form1
 		Me.B116.ForeColor = System.Drawing.Color.Gray
 		Me.B116.Location = New System.Drawing.Point(470, 217)
 		Me.B116.Name = "B116"
-		Me.B116.Size = New System.Drawing.Size(20, 16)
+		Me.B116.Size = New System.Drawing.Size(20, 19)
 		Me.B116.TabIndex = 51
 		Me.B116.Text = "0"
 		'
@@ -644,7 +644,7 @@ Partial Class Form1
 		Me.B115.ForeColor = System.Drawing.Color.Gray
 		Me.B115.Location = New System.Drawing.Point(450, 217)
 		Me.B115.Name = "B115"
-		Me.B115.Size = New System.Drawing.Size(20, 16)
+		Me.B115.Size = New System.Drawing.Size(20, 19)
 		Me.B115.TabIndex = 50
 		Me.B115.Text = "0"
 		'
@@ -655,7 +655,7 @@ Partial Class Form1
 		Me.B114.ForeColor = System.Drawing.Color.Gray
 		Me.B114.Location = New System.Drawing.Point(430, 217)
 		Me.B114.Name = "B114"
-		Me.B114.Size = New System.Drawing.Size(20, 16)
+		Me.B114.Size = New System.Drawing.Size(20, 19)
 		Me.B114.TabIndex = 49
 		Me.B114.Text = "0"
 		'
@@ -666,7 +666,7 @@ Partial Class Form1
 		Me.B113.ForeColor = System.Drawing.Color.Gray
 		Me.B113.Location = New System.Drawing.Point(410, 217)
 		Me.B113.Name = "B113"
-		Me.B113.Size = New System.Drawing.Size(20, 16)
+		Me.B113.Size = New System.Drawing.Size(20, 19)
 		Me.B113.TabIndex = 48
 		Me.B113.Text = "0"
 		'
@@ -677,7 +677,7 @@ Partial Class Form1
 		Me.B112.ForeColor = System.Drawing.Color.Gray
 		Me.B112.Location = New System.Drawing.Point(390, 217)
 		Me.B112.Name = "B112"
-		Me.B112.Size = New System.Drawing.Size(20, 16)
+		Me.B112.Size = New System.Drawing.Size(20, 19)
 		Me.B112.TabIndex = 47
 		Me.B112.Text = "0"
 		'
@@ -688,7 +688,7 @@ Partial Class Form1
 		Me.B111.ForeColor = System.Drawing.Color.Gray
 		Me.B111.Location = New System.Drawing.Point(370, 217)
 		Me.B111.Name = "B111"
-		Me.B111.Size = New System.Drawing.Size(20, 16)
+		Me.B111.Size = New System.Drawing.Size(20, 19)
 		Me.B111.TabIndex = 46
 		Me.B111.Text = "0"
 		'
@@ -699,7 +699,7 @@ Partial Class Form1
 		Me.B110.ForeColor = System.Drawing.Color.Gray
 		Me.B110.Location = New System.Drawing.Point(350, 217)
 		Me.B110.Name = "B110"
-		Me.B110.Size = New System.Drawing.Size(20, 16)
+		Me.B110.Size = New System.Drawing.Size(20, 19)
 		Me.B110.TabIndex = 45
 		Me.B110.Text = "0"
 		'
@@ -710,7 +710,7 @@ Partial Class Form1
 		Me.B137.ForeColor = System.Drawing.Color.Gray
 		Me.B137.Location = New System.Drawing.Point(490, 257)
 		Me.B137.Name = "B137"
-		Me.B137.Size = New System.Drawing.Size(20, 16)
+		Me.B137.Size = New System.Drawing.Size(20, 19)
 		Me.B137.TabIndex = 68
 		Me.B137.Text = "0"
 		'
@@ -721,7 +721,7 @@ Partial Class Form1
 		Me.B136.ForeColor = System.Drawing.Color.Gray
 		Me.B136.Location = New System.Drawing.Point(470, 257)
 		Me.B136.Name = "B136"
-		Me.B136.Size = New System.Drawing.Size(20, 16)
+		Me.B136.Size = New System.Drawing.Size(20, 19)
 		Me.B136.TabIndex = 67
 		Me.B136.Text = "0"
 		'
@@ -732,7 +732,7 @@ Partial Class Form1
 		Me.B135.ForeColor = System.Drawing.Color.Gray
 		Me.B135.Location = New System.Drawing.Point(450, 257)
 		Me.B135.Name = "B135"
-		Me.B135.Size = New System.Drawing.Size(20, 16)
+		Me.B135.Size = New System.Drawing.Size(20, 19)
 		Me.B135.TabIndex = 66
 		Me.B135.Text = "0"
 		'
@@ -743,7 +743,7 @@ Partial Class Form1
 		Me.B134.ForeColor = System.Drawing.Color.Gray
 		Me.B134.Location = New System.Drawing.Point(430, 257)
 		Me.B134.Name = "B134"
-		Me.B134.Size = New System.Drawing.Size(20, 16)
+		Me.B134.Size = New System.Drawing.Size(20, 19)
 		Me.B134.TabIndex = 65
 		Me.B134.Text = "0"
 		'
@@ -754,7 +754,7 @@ Partial Class Form1
 		Me.B133.ForeColor = System.Drawing.Color.Gray
 		Me.B133.Location = New System.Drawing.Point(410, 257)
 		Me.B133.Name = "B133"
-		Me.B133.Size = New System.Drawing.Size(20, 16)
+		Me.B133.Size = New System.Drawing.Size(20, 19)
 		Me.B133.TabIndex = 64
 		Me.B133.Text = "0"
 		'
@@ -765,7 +765,7 @@ Partial Class Form1
 		Me.B132.ForeColor = System.Drawing.Color.Gray
 		Me.B132.Location = New System.Drawing.Point(390, 257)
 		Me.B132.Name = "B132"
-		Me.B132.Size = New System.Drawing.Size(20, 16)
+		Me.B132.Size = New System.Drawing.Size(20, 19)
 		Me.B132.TabIndex = 63
 		Me.B132.Text = "0"
 		'
@@ -776,7 +776,7 @@ Partial Class Form1
 		Me.B131.ForeColor = System.Drawing.Color.Gray
 		Me.B131.Location = New System.Drawing.Point(370, 257)
 		Me.B131.Name = "B131"
-		Me.B131.Size = New System.Drawing.Size(20, 16)
+		Me.B131.Size = New System.Drawing.Size(20, 19)
 		Me.B131.TabIndex = 62
 		Me.B131.Text = "0"
 		'
@@ -787,7 +787,7 @@ Partial Class Form1
 		Me.B130.ForeColor = System.Drawing.Color.Gray
 		Me.B130.Location = New System.Drawing.Point(350, 257)
 		Me.B130.Name = "B130"
-		Me.B130.Size = New System.Drawing.Size(20, 16)
+		Me.B130.Size = New System.Drawing.Size(20, 19)
 		Me.B130.TabIndex = 61
 		Me.B130.Text = "0"
 		'
@@ -798,7 +798,7 @@ Partial Class Form1
 		Me.B127.ForeColor = System.Drawing.Color.Gray
 		Me.B127.Location = New System.Drawing.Point(490, 237)
 		Me.B127.Name = "B127"
-		Me.B127.Size = New System.Drawing.Size(20, 16)
+		Me.B127.Size = New System.Drawing.Size(20, 19)
 		Me.B127.TabIndex = 60
 		Me.B127.Text = "0"
 		'
@@ -809,7 +809,7 @@ Partial Class Form1
 		Me.B126.ForeColor = System.Drawing.Color.Gray
 		Me.B126.Location = New System.Drawing.Point(470, 237)
 		Me.B126.Name = "B126"
-		Me.B126.Size = New System.Drawing.Size(20, 16)
+		Me.B126.Size = New System.Drawing.Size(20, 19)
 		Me.B126.TabIndex = 59
 		Me.B126.Text = "0"
 		'
@@ -820,7 +820,7 @@ Partial Class Form1
 		Me.B125.ForeColor = System.Drawing.Color.Gray
 		Me.B125.Location = New System.Drawing.Point(450, 237)
 		Me.B125.Name = "B125"
-		Me.B125.Size = New System.Drawing.Size(20, 16)
+		Me.B125.Size = New System.Drawing.Size(20, 19)
 		Me.B125.TabIndex = 58
 		Me.B125.Text = "0"
 		'
@@ -831,7 +831,7 @@ Partial Class Form1
 		Me.B124.ForeColor = System.Drawing.Color.Gray
 		Me.B124.Location = New System.Drawing.Point(430, 237)
 		Me.B124.Name = "B124"
-		Me.B124.Size = New System.Drawing.Size(20, 16)
+		Me.B124.Size = New System.Drawing.Size(20, 19)
 		Me.B124.TabIndex = 57
 		Me.B124.Text = "0"
 		'
@@ -842,7 +842,7 @@ Partial Class Form1
 		Me.B123.ForeColor = System.Drawing.Color.Gray
 		Me.B123.Location = New System.Drawing.Point(410, 237)
 		Me.B123.Name = "B123"
-		Me.B123.Size = New System.Drawing.Size(20, 16)
+		Me.B123.Size = New System.Drawing.Size(20, 19)
 		Me.B123.TabIndex = 56
 		Me.B123.Text = "0"
 		'
@@ -853,7 +853,7 @@ Partial Class Form1
 		Me.B122.ForeColor = System.Drawing.Color.Gray
 		Me.B122.Location = New System.Drawing.Point(390, 237)
 		Me.B122.Name = "B122"
-		Me.B122.Size = New System.Drawing.Size(20, 16)
+		Me.B122.Size = New System.Drawing.Size(20, 19)
 		Me.B122.TabIndex = 55
 		Me.B122.Text = "0"
 		'
@@ -864,7 +864,7 @@ Partial Class Form1
 		Me.B121.ForeColor = System.Drawing.Color.Gray
 		Me.B121.Location = New System.Drawing.Point(370, 237)
 		Me.B121.Name = "B121"
-		Me.B121.Size = New System.Drawing.Size(20, 16)
+		Me.B121.Size = New System.Drawing.Size(20, 19)
 		Me.B121.TabIndex = 54
 		Me.B121.Text = "0"
 		'
@@ -875,7 +875,7 @@ Partial Class Form1
 		Me.B120.ForeColor = System.Drawing.Color.Gray
 		Me.B120.Location = New System.Drawing.Point(350, 237)
 		Me.B120.Name = "B120"
-		Me.B120.Size = New System.Drawing.Size(20, 16)
+		Me.B120.Size = New System.Drawing.Size(20, 19)
 		Me.B120.TabIndex = 53
 		Me.B120.Text = "0"
 		'
@@ -886,7 +886,7 @@ Partial Class Form1
 		Me.B037.ForeColor = System.Drawing.Color.Gray
 		Me.B037.Location = New System.Drawing.Point(266, 257)
 		Me.B037.Name = "B037"
-		Me.B037.Size = New System.Drawing.Size(20, 16)
+		Me.B037.Size = New System.Drawing.Size(20, 19)
 		Me.B037.TabIndex = 100
 		Me.B037.Text = "0"
 		'
@@ -897,7 +897,7 @@ Partial Class Form1
 		Me.B036.ForeColor = System.Drawing.Color.Gray
 		Me.B036.Location = New System.Drawing.Point(246, 257)
 		Me.B036.Name = "B036"
-		Me.B036.Size = New System.Drawing.Size(20, 16)
+		Me.B036.Size = New System.Drawing.Size(20, 19)
 		Me.B036.TabIndex = 99
 		Me.B036.Text = "0"
 		'
@@ -908,7 +908,7 @@ Partial Class Form1
 		Me.B035.ForeColor = System.Drawing.Color.Gray
 		Me.B035.Location = New System.Drawing.Point(226, 257)
 		Me.B035.Name = "B035"
-		Me.B035.Size = New System.Drawing.Size(20, 16)
+		Me.B035.Size = New System.Drawing.Size(20, 19)
 		Me.B035.TabIndex = 98
 		Me.B035.Text = "0"
 		'
@@ -919,7 +919,7 @@ Partial Class Form1
 		Me.B034.ForeColor = System.Drawing.Color.Gray
 		Me.B034.Location = New System.Drawing.Point(206, 257)
 		Me.B034.Name = "B034"
-		Me.B034.Size = New System.Drawing.Size(20, 16)
+		Me.B034.Size = New System.Drawing.Size(20, 19)
 		Me.B034.TabIndex = 97
 		Me.B034.Text = "0"
 		'
@@ -930,7 +930,7 @@ Partial Class Form1
 		Me.B033.ForeColor = System.Drawing.Color.Gray
 		Me.B033.Location = New System.Drawing.Point(186, 257)
 		Me.B033.Name = "B033"
-		Me.B033.Size = New System.Drawing.Size(20, 16)
+		Me.B033.Size = New System.Drawing.Size(20, 19)
 		Me.B033.TabIndex = 96
 		Me.B033.Text = "0"
 		'
@@ -941,7 +941,7 @@ Partial Class Form1
 		Me.B032.ForeColor = System.Drawing.Color.Gray
 		Me.B032.Location = New System.Drawing.Point(166, 257)
 		Me.B032.Name = "B032"
-		Me.B032.Size = New System.Drawing.Size(20, 16)
+		Me.B032.Size = New System.Drawing.Size(20, 19)
 		Me.B032.TabIndex = 95
 		Me.B032.Text = "0"
 		'
@@ -952,7 +952,7 @@ Partial Class Form1
 		Me.B031.ForeColor = System.Drawing.Color.Gray
 		Me.B031.Location = New System.Drawing.Point(146, 257)
 		Me.B031.Name = "B031"
-		Me.B031.Size = New System.Drawing.Size(20, 16)
+		Me.B031.Size = New System.Drawing.Size(20, 19)
 		Me.B031.TabIndex = 94
 		Me.B031.Text = "0"
 		'
@@ -963,7 +963,7 @@ Partial Class Form1
 		Me.B030.ForeColor = System.Drawing.Color.Gray
 		Me.B030.Location = New System.Drawing.Point(126, 257)
 		Me.B030.Name = "B030"
-		Me.B030.Size = New System.Drawing.Size(20, 16)
+		Me.B030.Size = New System.Drawing.Size(20, 19)
 		Me.B030.TabIndex = 93
 		Me.B030.Text = "0"
 		'
@@ -974,7 +974,7 @@ Partial Class Form1
 		Me.B027.ForeColor = System.Drawing.Color.Gray
 		Me.B027.Location = New System.Drawing.Point(266, 237)
 		Me.B027.Name = "B027"
-		Me.B027.Size = New System.Drawing.Size(20, 16)
+		Me.B027.Size = New System.Drawing.Size(20, 19)
 		Me.B027.TabIndex = 92
 		Me.B027.Text = "0"
 		'
@@ -985,7 +985,7 @@ Partial Class Form1
 		Me.B026.ForeColor = System.Drawing.Color.Gray
 		Me.B026.Location = New System.Drawing.Point(246, 237)
 		Me.B026.Name = "B026"
-		Me.B026.Size = New System.Drawing.Size(20, 16)
+		Me.B026.Size = New System.Drawing.Size(20, 19)
 		Me.B026.TabIndex = 91
 		Me.B026.Text = "0"
 		'
@@ -996,7 +996,7 @@ Partial Class Form1
 		Me.B025.ForeColor = System.Drawing.Color.Gray
 		Me.B025.Location = New System.Drawing.Point(226, 237)
 		Me.B025.Name = "B025"
-		Me.B025.Size = New System.Drawing.Size(20, 16)
+		Me.B025.Size = New System.Drawing.Size(20, 19)
 		Me.B025.TabIndex = 90
 		Me.B025.Text = "0"
 		'
@@ -1007,7 +1007,7 @@ Partial Class Form1
 		Me.B024.ForeColor = System.Drawing.Color.Gray
 		Me.B024.Location = New System.Drawing.Point(206, 237)
 		Me.B024.Name = "B024"
-		Me.B024.Size = New System.Drawing.Size(20, 16)
+		Me.B024.Size = New System.Drawing.Size(20, 19)
 		Me.B024.TabIndex = 89
 		Me.B024.Text = "0"
 		'
@@ -1018,7 +1018,7 @@ Partial Class Form1
 		Me.B023.ForeColor = System.Drawing.Color.Gray
 		Me.B023.Location = New System.Drawing.Point(186, 237)
 		Me.B023.Name = "B023"
-		Me.B023.Size = New System.Drawing.Size(20, 16)
+		Me.B023.Size = New System.Drawing.Size(20, 19)
 		Me.B023.TabIndex = 88
 		Me.B023.Text = "0"
 		'
@@ -1029,7 +1029,7 @@ Partial Class Form1
 		Me.B022.ForeColor = System.Drawing.Color.Gray
 		Me.B022.Location = New System.Drawing.Point(166, 237)
 		Me.B022.Name = "B022"
-		Me.B022.Size = New System.Drawing.Size(20, 16)
+		Me.B022.Size = New System.Drawing.Size(20, 19)
 		Me.B022.TabIndex = 87
 		Me.B022.Text = "0"
 		'
@@ -1040,7 +1040,7 @@ Partial Class Form1
 		Me.B021.ForeColor = System.Drawing.Color.Gray
 		Me.B021.Location = New System.Drawing.Point(146, 237)
 		Me.B021.Name = "B021"
-		Me.B021.Size = New System.Drawing.Size(20, 16)
+		Me.B021.Size = New System.Drawing.Size(20, 19)
 		Me.B021.TabIndex = 86
 		Me.B021.Text = "0"
 		'
@@ -1051,7 +1051,7 @@ Partial Class Form1
 		Me.B020.ForeColor = System.Drawing.Color.Gray
 		Me.B020.Location = New System.Drawing.Point(126, 237)
 		Me.B020.Name = "B020"
-		Me.B020.Size = New System.Drawing.Size(20, 16)
+		Me.B020.Size = New System.Drawing.Size(20, 19)
 		Me.B020.TabIndex = 85
 		Me.B020.Text = "0"
 		'
@@ -1062,7 +1062,7 @@ Partial Class Form1
 		Me.B017.ForeColor = System.Drawing.Color.Gray
 		Me.B017.Location = New System.Drawing.Point(266, 217)
 		Me.B017.Name = "B017"
-		Me.B017.Size = New System.Drawing.Size(20, 16)
+		Me.B017.Size = New System.Drawing.Size(20, 19)
 		Me.B017.TabIndex = 84
 		Me.B017.Text = "0"
 		'
@@ -1073,7 +1073,7 @@ Partial Class Form1
 		Me.B016.ForeColor = System.Drawing.Color.Gray
 		Me.B016.Location = New System.Drawing.Point(246, 217)
 		Me.B016.Name = "B016"
-		Me.B016.Size = New System.Drawing.Size(20, 16)
+		Me.B016.Size = New System.Drawing.Size(20, 19)
 		Me.B016.TabIndex = 83
 		Me.B016.Text = "0"
 		'
@@ -1084,7 +1084,7 @@ Partial Class Form1
 		Me.B015.ForeColor = System.Drawing.Color.Gray
 		Me.B015.Location = New System.Drawing.Point(226, 217)
 		Me.B015.Name = "B015"
-		Me.B015.Size = New System.Drawing.Size(20, 16)
+		Me.B015.Size = New System.Drawing.Size(20, 19)
 		Me.B015.TabIndex = 82
 		Me.B015.Text = "0"
 		'
@@ -1095,7 +1095,7 @@ Partial Class Form1
 		Me.B014.ForeColor = System.Drawing.Color.Gray
 		Me.B014.Location = New System.Drawing.Point(206, 217)
 		Me.B014.Name = "B014"
-		Me.B014.Size = New System.Drawing.Size(20, 16)
+		Me.B014.Size = New System.Drawing.Size(20, 19)
 		Me.B014.TabIndex = 81
 		Me.B014.Text = "0"
 		'
@@ -1106,7 +1106,7 @@ Partial Class Form1
 		Me.B013.ForeColor = System.Drawing.Color.Gray
 		Me.B013.Location = New System.Drawing.Point(186, 217)
 		Me.B013.Name = "B013"
-		Me.B013.Size = New System.Drawing.Size(20, 16)
+		Me.B013.Size = New System.Drawing.Size(20, 19)
 		Me.B013.TabIndex = 80
 		Me.B013.Text = "0"
 		'
@@ -1117,7 +1117,7 @@ Partial Class Form1
 		Me.B012.ForeColor = System.Drawing.Color.Gray
 		Me.B012.Location = New System.Drawing.Point(166, 217)
 		Me.B012.Name = "B012"
-		Me.B012.Size = New System.Drawing.Size(20, 16)
+		Me.B012.Size = New System.Drawing.Size(20, 19)
 		Me.B012.TabIndex = 79
 		Me.B012.Text = "0"
 		'
@@ -1128,7 +1128,7 @@ Partial Class Form1
 		Me.B011.ForeColor = System.Drawing.Color.Gray
 		Me.B011.Location = New System.Drawing.Point(146, 217)
 		Me.B011.Name = "B011"
-		Me.B011.Size = New System.Drawing.Size(20, 16)
+		Me.B011.Size = New System.Drawing.Size(20, 19)
 		Me.B011.TabIndex = 78
 		Me.B011.Text = "0"
 		'
@@ -1139,7 +1139,7 @@ Partial Class Form1
 		Me.B010.ForeColor = System.Drawing.Color.Gray
 		Me.B010.Location = New System.Drawing.Point(126, 217)
 		Me.B010.Name = "B010"
-		Me.B010.Size = New System.Drawing.Size(20, 16)
+		Me.B010.Size = New System.Drawing.Size(20, 19)
 		Me.B010.TabIndex = 77
 		Me.B010.Text = "0"
 		'
@@ -1150,7 +1150,7 @@ Partial Class Form1
 		Me.B007.ForeColor = System.Drawing.Color.Gray
 		Me.B007.Location = New System.Drawing.Point(266, 197)
 		Me.B007.Name = "B007"
-		Me.B007.Size = New System.Drawing.Size(20, 16)
+		Me.B007.Size = New System.Drawing.Size(20, 19)
 		Me.B007.TabIndex = 76
 		Me.B007.Text = "0"
 		'
@@ -1161,7 +1161,7 @@ Partial Class Form1
 		Me.B006.ForeColor = System.Drawing.Color.Gray
 		Me.B006.Location = New System.Drawing.Point(246, 197)
 		Me.B006.Name = "B006"
-		Me.B006.Size = New System.Drawing.Size(20, 16)
+		Me.B006.Size = New System.Drawing.Size(20, 19)
 		Me.B006.TabIndex = 75
 		Me.B006.Text = "0"
 		'
@@ -1172,7 +1172,7 @@ Partial Class Form1
 		Me.B005.ForeColor = System.Drawing.Color.Gray
 		Me.B005.Location = New System.Drawing.Point(226, 197)
 		Me.B005.Name = "B005"
-		Me.B005.Size = New System.Drawing.Size(20, 16)
+		Me.B005.Size = New System.Drawing.Size(20, 19)
 		Me.B005.TabIndex = 74
 		Me.B005.Text = "0"
 		'
@@ -1183,7 +1183,7 @@ Partial Class Form1
 		Me.B004.ForeColor = System.Drawing.Color.Gray
 		Me.B004.Location = New System.Drawing.Point(206, 197)
 		Me.B004.Name = "B004"
-		Me.B004.Size = New System.Drawing.Size(20, 16)
+		Me.B004.Size = New System.Drawing.Size(20, 19)
 		Me.B004.TabIndex = 73
 		Me.B004.Text = "0"
 		'
@@ -1194,7 +1194,7 @@ Partial Class Form1
 		Me.B003.ForeColor = System.Drawing.Color.Gray
 		Me.B003.Location = New System.Drawing.Point(186, 197)
 		Me.B003.Name = "B003"
-		Me.B003.Size = New System.Drawing.Size(20, 16)
+		Me.B003.Size = New System.Drawing.Size(20, 19)
 		Me.B003.TabIndex = 72
 		Me.B003.Text = "0"
 		'
@@ -1205,7 +1205,7 @@ Partial Class Form1
 		Me.B002.ForeColor = System.Drawing.Color.Gray
 		Me.B002.Location = New System.Drawing.Point(166, 197)
 		Me.B002.Name = "B002"
-		Me.B002.Size = New System.Drawing.Size(20, 16)
+		Me.B002.Size = New System.Drawing.Size(20, 19)
 		Me.B002.TabIndex = 71
 		Me.B002.Text = "0"
 		'
@@ -1216,7 +1216,7 @@ Partial Class Form1
 		Me.B001.ForeColor = System.Drawing.Color.Gray
 		Me.B001.Location = New System.Drawing.Point(146, 197)
 		Me.B001.Name = "B001"
-		Me.B001.Size = New System.Drawing.Size(20, 16)
+		Me.B001.Size = New System.Drawing.Size(20, 19)
 		Me.B001.TabIndex = 70
 		Me.B001.Text = "0"
 		'
@@ -1227,7 +1227,7 @@ Partial Class Form1
 		Me.B000.ForeColor = System.Drawing.Color.Gray
 		Me.B000.Location = New System.Drawing.Point(126, 197)
 		Me.B000.Name = "B000"
-		Me.B000.Size = New System.Drawing.Size(20, 16)
+		Me.B000.Size = New System.Drawing.Size(20, 19)
 		Me.B000.TabIndex = 69
 		Me.B000.Text = "0"
 		'

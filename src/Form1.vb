@@ -362,6 +362,14 @@ Friend Class Form1
     End Sub
 
     ''' <summary>
+    ''' Shows the selected board's current port state after Get Devices and after each change of
+    ''' board.
+    ''' </summary>
+    Private Sub ShowPorts()
+        ReadPorts()
+    End Sub
+
+    ''' <summary>
     ''' Reads each port on its own through an opened handle. On the first failure it shows the DLL
     ''' message, closes the handle and leaves the indicators unchanged.
     ''' </summary>
