@@ -30,12 +30,12 @@ static Outputs outputs[MAX_BOARDS];
 static int noutputs;
 static char handles[MAX_BOARDS][64];
 
-static int bits(const char *desc, int at)
+static int ports(const char *desc, int at, int most)
 {
     char field[3] = {0};
     if ((int)strlen(desc) > at)
         strncpy(field, desc + at, 2);
-    return atoi(field) / 8;
+    return atoi(field) / 8 > most ? most : atoi(field) / 8;
 }
 
 static int load(void)
@@ -57,8 +57,8 @@ static int load(void)
         snprintf(b->serial, sizeof b->serial, "%s", line);
         snprintf(b->desc, sizeof b->desc, "%s", desc);
         b->inputs = (unsigned int)strtoul(inputs, NULL, 16);
-        b->nin = bits(b->desc, 6) > 4 ? 4 : bits(b->desc, 6);
-        b->nout = bits(b->desc, 8) > 8 ? 8 : bits(b->desc, 8);
+        b->nin = ports(b->desc, 6, 4);
+        b->nout = ports(b->desc, 8, 8);
         nboards++;
     }
     fclose(f);
@@ -77,9 +77,14 @@ static Board *find(const char *sn, char *errMsg)
     return NULL;
 }
 
+static int isopen(int hDIO)
+{
+    return hDIO >= 1 && hDIO <= MAX_BOARDS && handles[hDIO - 1][0];
+}
+
 static Board *byhandle(int hDIO, char *errMsg)
 {
-    if (hDIO < 1 || hDIO > MAX_BOARDS || !handles[hDIO - 1][0]) {
+    if (!isopen(hDIO)) {
         sprintf(errMsg, "Invalid handle %d", hDIO);
         return NULL;
     }
@@ -106,10 +111,11 @@ static int pack(const unsigned char *ports)
 
 static void unpack(const Board *b, int first, unsigned int word)
 {
+    unsigned char *o = out(b);
     int i;
     for (i = first; i < first + 4; i++)
         if (i < b->nout)
-            out(b)[i] = (unsigned char)(word >> (8 * (3 - i + first)));
+            o[i] = (unsigned char)(word >> (8 * (3 - i + first)));
 }
 
 int RP_ListDIO(int *NumDevices, char *SNList, char *DscList)
@@ -142,7 +148,7 @@ int RP_OpenDIO(const char *SN, int *hDIO)
 
 int RP_CloseDIO(int hDIO)
 {
-    if (hDIO < 1 || hDIO > MAX_BOARDS || !handles[hDIO - 1][0])
+    if (!isopen(hDIO))
         return 1;
     handles[hDIO - 1][0] = 0;
     return 0;
