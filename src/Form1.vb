@@ -235,7 +235,8 @@ Friend Class Form1
             Next BitNum
         Next PortNum
 
-        MaxInputPort = Val(tbNumInPorts.Text)
+        ' Output port count, at most the four B1xx rows.
+        MaxInputPort = Math.Min(Val(tbNumOutPorts.Text), 4)
 
         For PortNum = 0 To MaxInputPort - 1
             For BitNum = 0 To 7
@@ -379,6 +380,7 @@ Friend Class Form1
         Dim ret As Integer
         Dim portData As Byte
         Dim MaxInputPort As Integer
+        Dim MaxOutputPort As Integer
         Dim PortNum As Integer
         Dim InakArray(3) As Byte
         Dim OutakArray(3) As Byte
@@ -410,7 +412,11 @@ Friend Class Form1
                     RP_CloseDIO(hDIO)
                     Exit Sub
                 End If
+            Next PortNum
 
+            MaxOutputPort = Math.Min(Val(tbNumOutPorts.Text), 4)
+
+            For PortNum = 0 To MaxOutputPort - 1
                 ' Output port n is read back from device port n + 16; input ports use their own
                 ' number.
                 ret = RP_ReadPort(hDIO, CType(PortNum + 16, Byte), portData, errMsg)

@@ -133,6 +133,16 @@ Public Class Form1Tests
         Assert.Equal("Board RP-1 not found", Form.Text1.Text)
         Assert.Equal("FE7F00FF", Rows("B0"))
         Assert.Equal("FFFF3CFF", Rows("B1"))
+
+        ' Outputs are read back up to the output count, not the input count, so a click keeps them.
+        Plug("RP-2,USBDIO1632,FFFFFFFF", "RP-3,USBDIO3216,FFFFFFFF")
+        RP_WriteAll_SN("RP-2", &H12345678, -1, New System.Text.StringBuilder(513))
+        Form.Command1.PerformClick()
+        Assert.Equal("12345678", Rows("B1"))
+        ClickLed("B100")
+        Assert.Equal("13345678", Outputs("RP-2", 4))
+        Form.ComboBox1.SelectedIndex = 1
+        Assert.Equal("FFFFFFFF", Rows("B1"))
     End Sub
 
     <Fact>
