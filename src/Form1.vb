@@ -193,7 +193,7 @@ Friend Class Form1
         Dim LEDArray(,) As System.Windows.Forms.Label
         Dim PortNum As Integer
         Dim BitNum As Integer
-        Dim MaxInputPort As Integer
+        Dim MaxOutputPort As Integer
         LEDArray = New System.Windows.Forms.Label(3, 7) {}
         LEDArray(0, 0) = B100
         LEDArray(0, 1) = B101
@@ -236,9 +236,9 @@ Friend Class Form1
         Next PortNum
 
         ' Output port count, at most the four B1xx rows.
-        MaxInputPort = Math.Min(Val(tbNumOutPorts.Text), 4)
+        MaxOutputPort = Math.Min(Val(tbNumOutPorts.Text), 4)
 
-        For PortNum = 0 To MaxInputPort - 1
+        For PortNum = 0 To MaxOutputPort - 1
             For BitNum = 0 To 7
                 If ((PortArray(PortNum) >> BitNum) And 1) <> 0 Then
                     LEDArray(PortNum, BitNum).ForeColor = System.Drawing.Color.Gray
@@ -382,8 +382,8 @@ Friend Class Form1
         Dim MaxInputPort As Integer
         Dim MaxOutputPort As Integer
         Dim PortNum As Integer
-        Dim InakArray(3) As Byte
-        Dim OutakArray(3) As Byte
+        Dim InputArray(3) As Byte
+        Dim OutputArray(3) As Byte
 
         ' A zero or unparsable input count stops here, before the selected serial number is read.
         If Val(tbNumInPorts.Text) < 1 Then
@@ -406,7 +406,7 @@ Friend Class Form1
             For PortNum = 0 To MaxInputPort - 1
                 ret = RP_ReadPort(hDIO, CType(PortNum, Byte), portData, errMsg)
                 If ret = 0 Then
-                    InakArray(PortNum) = portData
+                    InputArray(PortNum) = portData
                 Else
                     Text1.Text = errMsg.ToString
                     RP_CloseDIO(hDIO)
@@ -421,7 +421,7 @@ Friend Class Form1
                 ' number.
                 ret = RP_ReadPort(hDIO, CType(PortNum + 16, Byte), portData, errMsg)
                 If ret = 0 Then
-                    OutakArray(PortNum) = portData
+                    OutputArray(PortNum) = portData
                 Else
                     Text1.Text = errMsg.ToString
                     RP_CloseDIO(hDIO)
@@ -429,8 +429,8 @@ Friend Class Form1
                 End If
             Next PortNum
 
-            SetInputs(InakArray)
-            SetOutputs(OutakArray)
+            SetInputs(InputArray)
+            SetOutputs(OutputArray)
 
             RP_CloseDIO(hDIO)
 
@@ -443,17 +443,17 @@ Friend Class Form1
     End Sub
 
     ''' <summary>
-    ''' One call returns inputs in InakLP and outputs in InakHP. On failure the indicators are left
+    ''' One call returns inputs in PortsLP and outputs in PortsHP. On failure the indicators are left
     ''' as they were.
     ''' </summary>
     Private Sub ReadAll()
         Dim errMsg As System.Text.StringBuilder
         Dim hDIO As Integer
         Dim ret As Integer
-        Dim InakLP, InakHP As Integer
-        Dim InakArray(3) As Byte
+        Dim PortsLP, PortsHP As Integer
+        Dim InputArray(3) As Byte
         Dim PortNum As Integer
-        Dim OutakArray(3) As Byte
+        Dim OutputArray(3) As Byte
 
         If Val(tbNumInPorts.Text) < 1 Then
             Exit Sub
@@ -468,20 +468,20 @@ Friend Class Form1
 
         If (ret = 0) Then
 
-            ret = RP_ReadAll(hDIO, InakLP, InakHP, errMsg)
+            ret = RP_ReadAll(hDIO, PortsLP, PortsHP, errMsg)
 
             If ret = 0 Then
 
                 ' Counting down from 3 takes the low byte first, so port 3 gets the least
-                ' significant byte and port 0 the most significant. Example: InakLP = &H12345678
+                ' significant byte and port 0 the most significant. Example: PortsLP = &H12345678
                 ' gives ports 0..3 = &H12, &H34, &H56, &H78. The &HFF mask keeps the sign of the
                 ' shifted value from reaching the bytes.
                 For PortNum = 3 To 0 Step -1
 
-                    InakArray(PortNum) = CType(InakLP And &HFF, Byte)
-                    OutakArray(PortNum) = CType(InakHP And &HFF, Byte)
-                    InakLP = InakLP >> 8
-                    InakHP = InakHP >> 8
+                    InputArray(PortNum) = CType(PortsLP And &HFF, Byte)
+                    OutputArray(PortNum) = CType(PortsHP And &HFF, Byte)
+                    PortsLP = PortsLP >> 8
+                    PortsHP = PortsHP >> 8
 
                 Next PortNum
             Else
@@ -490,8 +490,8 @@ Friend Class Form1
                 Exit Sub
             End If
 
-            SetInputs(InakArray)
-            SetOutputs(OutakArray)
+            SetInputs(InputArray)
+            SetOutputs(OutputArray)
 
             RP_CloseDIO(hDIO)
 
@@ -509,10 +509,10 @@ Friend Class Form1
     Private Sub ReadAllSN()
         Dim errMsg As System.Text.StringBuilder
         Dim ret As Integer
-        Dim InakLP, InakHP As Integer
-        Dim InakArray(3) As Byte
+        Dim PortsLP, PortsHP As Integer
+        Dim InputArray(3) As Byte
         Dim PortNum As Integer
-        Dim OutakArray(3) As Byte
+        Dim OutputArray(3) As Byte
 
         If Val(tbNumInPorts.Text) < 1 Then
             Exit Sub
@@ -523,7 +523,7 @@ Friend Class Form1
         errMsg = New System.Text.StringBuilder(513)
         SerialNum = ComboBox1.SelectedItem.ToString
 
-        ret = RP_ReadAll_SN(SerialNum, InakLP, InakHP, errMsg)
+        ret = RP_ReadAll_SN(SerialNum, PortsLP, PortsHP, errMsg)
 
         If ret = 0 Then
 
@@ -531,15 +531,15 @@ Friend Class Form1
             ' byte.
             For PortNum = 3 To 0 Step -1
 
-                InakArray(PortNum) = CType(InakLP And &HFF, Byte)
-                OutakArray(PortNum) = CType(InakHP And &HFF, Byte)
-                InakLP = InakLP >> 8
-                InakHP = InakHP >> 8
+                InputArray(PortNum) = CType(PortsLP And &HFF, Byte)
+                OutputArray(PortNum) = CType(PortsHP And &HFF, Byte)
+                PortsLP = PortsLP >> 8
+                PortsHP = PortsHP >> 8
 
             Next PortNum
 
-            SetInputs(InakArray)
-            SetOutputs(OutakArray)
+            SetInputs(InputArray)
+            SetOutputs(OutputArray)
 
         Else
             Text1.Text = errMsg.ToString
@@ -556,40 +556,40 @@ Friend Class Form1
         Dim hDIO As Integer
         Dim ret As Integer
         Dim PortNum As Integer
-        Dim LastSerialNumber As String
-        Dim IakArray(7) As Byte
+        Dim SerialNum As String
+        Dim OutputArray(7) As Byte
         Dim Iaksval As Byte
-        Dim MaxInakPort As Integer
+        Dim MaxOutputPort As Integer
 
-        IakArray(0) = 255
-        IakArray(1) = 255
-        IakArray(2) = 255
-        IakArray(3) = 255
-        IakArray(4) = 255
-        IakArray(5) = 255
-        IakArray(6) = 255
-        IakArray(7) = 255
+        OutputArray(0) = 255
+        OutputArray(1) = 255
+        OutputArray(2) = 255
+        OutputArray(3) = 255
+        OutputArray(4) = 255
+        OutputArray(5) = 255
+        OutputArray(6) = 255
+        OutputArray(7) = 255
 
         ' A zero or unparsable output count stops here, before the serial number is read.
         If Val(tbNumOutPorts.Text) < 1 Then
             Exit Sub
         End If
 
-        LastSerialNumber = New String(CChar(ControlChars.NullChar), 100)
+        SerialNum = New String(CChar(ControlChars.NullChar), 100)
         errMsg = New System.Text.StringBuilder(513)
 
-        LastSerialNumber = ComboBox1.SelectedItem.ToString
+        SerialNum = ComboBox1.SelectedItem.ToString
 
-        ret = RP_OpenDIO(LastSerialNumber, hDIO)
+        ret = RP_OpenDIO(SerialNum, hDIO)
 
         If (ret = 0) Then
 
-            MaxInakPort = Val(tbNumOutPorts.Text)
+            MaxOutputPort = Val(tbNumOutPorts.Text)
 
-            GetOutputs(IakArray)
+            GetOutputs(OutputArray)
 
-            For PortNum = 0 To MaxInakPort - 1
-                Iaksval = IakArray(PortNum)
+            For PortNum = 0 To MaxOutputPort - 1
+                Iaksval = OutputArray(PortNum)
                 ' Output ports are written at the same +16 offset used when reading them back.
                 ret = RP_WritePort(hDIO, CType(PortNum + 16, Byte), Iaksval, errMsg)
 
@@ -618,55 +618,55 @@ Friend Class Form1
         Dim hDIO As Integer
         Dim ret As Integer
         Dim PortNum As Integer
-        Dim LastSerialNumber As String
-        Dim IakArray(7) As Byte
-        Dim MaxInakPort As Integer
-        Dim InakLP As Integer
-        Dim InakHP As Integer
+        Dim SerialNum As String
+        Dim OutputArray(7) As Byte
+        Dim MaxOutputPort As Integer
+        Dim PortsLP As Integer
+        Dim PortsHP As Integer
 
-        IakArray(0) = 255
-        IakArray(1) = 255
-        IakArray(2) = 255
-        IakArray(3) = 255
-        IakArray(4) = 255
-        IakArray(5) = 255
-        IakArray(6) = 255
-        IakArray(7) = 255
-        InakLP = -1
-        InakHP = -1
+        OutputArray(0) = 255
+        OutputArray(1) = 255
+        OutputArray(2) = 255
+        OutputArray(3) = 255
+        OutputArray(4) = 255
+        OutputArray(5) = 255
+        OutputArray(6) = 255
+        OutputArray(7) = 255
+        PortsLP = -1
+        PortsHP = -1
 
         If Val(tbNumOutPorts.Text) < 1 Then
             Exit Sub
         End If
 
-        LastSerialNumber = New String(CChar(ControlChars.NullChar), 100)
+        SerialNum = New String(CChar(ControlChars.NullChar), 100)
         errMsg = New System.Text.StringBuilder(513)
 
-        LastSerialNumber = ComboBox1.SelectedItem.ToString
+        SerialNum = ComboBox1.SelectedItem.ToString
 
-        ret = RP_OpenDIO(LastSerialNumber, hDIO)
+        ret = RP_OpenDIO(SerialNum, hDIO)
 
         If (ret = 0) Then
 
-            MaxInakPort = Val(tbNumOutPorts.Text)
+            MaxOutputPort = Val(tbNumOutPorts.Text)
 
-            GetOutputs(IakArray)
+            GetOutputs(OutputArray)
 
             ' Packing mirrors the unpack order in ReadAll, so port 0 ends in the high byte. The
             ' four 8-bit shifts push all of the -1 start value out. After each shift the low byte
             ' is zero, so adding a byte never carries. Example: ports 0..3 = &H12, &H34, &H56,
-            ' &H78 give InakLP = &H12345678.
+            ' &H78 give PortsLP = &H12345678.
             For PortNum = 0 To 7
                 If PortNum < 4 Then
-                    InakLP = (InakLP << 8)
-                    InakLP = InakLP + IakArray(PortNum)
+                    PortsLP = (PortsLP << 8)
+                    PortsLP = PortsLP + OutputArray(PortNum)
                 Else
-                    InakHP = (InakHP << 8)
-                    InakHP = InakHP + IakArray(PortNum)
+                    PortsHP = (PortsHP << 8)
+                    PortsHP = PortsHP + OutputArray(PortNum)
                 End If
             Next PortNum
 
-            ret = RP_WriteAll(hDIO, InakLP, InakHP, errMsg)
+            ret = RP_WriteAll(hDIO, PortsLP, PortsHP, errMsg)
 
             If ret <> 0 Then
                 Text1.Text = errMsg.ToString
@@ -683,29 +683,29 @@ Friend Class Form1
     End Sub
 
     ''' <summary>
-    ''' Writes all output ports in one call addressed by serial number. InakLP carries ports 0 to 3
-    ''' and InakHP ports 4 to 7.
+    ''' Writes all output ports in one call addressed by serial number. PortsLP carries ports 0 to 3
+    ''' and PortsHP ports 4 to 7.
     ''' </summary>
     Private Sub WriteAllSN()
         Dim errMsg As System.Text.StringBuilder
         Dim ret As Integer
         Dim PortNum As Integer
-        Dim IakArray(7) As Byte
-        Dim MaxInakPort As Integer
-        Dim InakLP As Integer
-        Dim InakHP As Integer
+        Dim OutputArray(7) As Byte
+        Dim MaxOutputPort As Integer
+        Dim PortsLP As Integer
+        Dim PortsHP As Integer
         Dim SerialNum As String
 
-        IakArray(0) = 255
-        IakArray(1) = 255
-        IakArray(2) = 255
-        IakArray(3) = 255
-        IakArray(4) = 255
-        IakArray(5) = 255
-        IakArray(6) = 255
-        IakArray(7) = 255
-        InakLP = -1
-        InakHP = -1
+        OutputArray(0) = 255
+        OutputArray(1) = 255
+        OutputArray(2) = 255
+        OutputArray(3) = 255
+        OutputArray(4) = 255
+        OutputArray(5) = 255
+        OutputArray(6) = 255
+        OutputArray(7) = 255
+        PortsLP = -1
+        PortsHP = -1
 
         If Val(tbNumOutPorts.Text) < 1 Then
             Exit Sub
@@ -715,23 +715,23 @@ Friend Class Form1
         errMsg = New System.Text.StringBuilder(513)
         SerialNum = ComboBox1.SelectedItem.ToString
 
-        MaxInakPort = Val(tbNumOutPorts.Text)
+        MaxOutputPort = Val(tbNumOutPorts.Text)
 
-        GetOutputs(IakArray)
+        GetOutputs(OutputArray)
 
-        ' Same packing as WriteAll: ports 0 to 3 go into InakLP and ports 4 to 7 into InakHP, with
+        ' Same packing as WriteAll: ports 0 to 3 go into PortsLP and ports 4 to 7 into PortsHP, with
         ' the lowest port in the high byte.
         For PortNum = 0 To 7
             If PortNum < 4 Then
-                InakLP = (InakLP << 8)
-                InakLP = InakLP + IakArray(PortNum)
+                PortsLP = (PortsLP << 8)
+                PortsLP = PortsLP + OutputArray(PortNum)
             Else
-                InakHP = (InakHP << 8)
-                InakHP = InakHP + IakArray(PortNum)
+                PortsHP = (PortsHP << 8)
+                PortsHP = PortsHP + OutputArray(PortNum)
             End If
         Next PortNum
 
-        ret = RP_WriteAll_SN(SerialNum, InakLP, InakHP, errMsg)
+        ret = RP_WriteAll_SN(SerialNum, PortsLP, PortsHP, errMsg)
 
         If ret <> 0 Then
             Text1.Text = errMsg.ToString
