@@ -35,8 +35,6 @@ Friend Class Form1
         ' capacity is the buffer space handed to it.
         SNList = New System.Text.StringBuilder(513)
         DscList = New System.Text.StringBuilder(1025)
-        SerialNumbers = New String(CChar(ControlChars.NullChar), 513)
-        DeviceDescriptions = New String(CChar(ControlChars.NullChar), 1025)
 
         ret = RP_ListDIO(NumDevices, SNList, DscList)
 
@@ -70,8 +68,8 @@ Friend Class Form1
                 ' counts and divided by 8 to give port counts. Example: "32" gives 4 ports. A
                 ' non-numeric field gives 0, which later makes reads and writes return at once. A
                 ' count that is not a multiple of 8 gives a fraction.
-                tbNumInPorts.Text = CStr(Val(Mid(CStr(ComboBox2.Text), 7, 2)) / 8)
-                tbNumOutPorts.Text = CStr(Val(Mid(CStr(ComboBox2.Text), 9, 2)) / 8)
+                tbNumInPorts.Text = CStr(Val(Mid(ComboBox2.Text, 7, 2)) / 8)
+                tbNumOutPorts.Text = CStr(Val(Mid(ComboBox2.Text, 9, 2)) / 8)
             End If
 
             ShowPorts()
@@ -101,8 +99,8 @@ Friend Class Form1
             ' to the value it already holds raises no event, so the two handlers do not call each
             ' other without end.
             ComboBox2.SelectedIndex = ComboBox1.SelectedIndex
-            tbNumInPorts.Text = CStr(Val(Mid(CStr(ComboBox2.Text), 7, 2)) / 8)
-            tbNumOutPorts.Text = CStr(Val(Mid(CStr(ComboBox2.Text), 9, 2)) / 8)
+            tbNumInPorts.Text = CStr(Val(Mid(ComboBox2.Text, 7, 2)) / 8)
+            tbNumOutPorts.Text = CStr(Val(Mid(ComboBox2.Text, 9, 2)) / 8)
             ShowPorts()
         End If
     End Sub
@@ -112,8 +110,8 @@ Friend Class Form1
             ComboBox1.SelectedIndex = ComboBox2.SelectedIndex
         End If
         If ComboBox2.Items.Count > 0 Then
-            tbNumInPorts.Text = CStr(Val(Mid(CStr(ComboBox2.Text), 7, 2)) / 8)
-            tbNumOutPorts.Text = CStr(Val(Mid(CStr(ComboBox2.Text), 9, 2)) / 8)
+            tbNumInPorts.Text = CStr(Val(Mid(ComboBox2.Text, 7, 2)) / 8)
+            tbNumOutPorts.Text = CStr(Val(Mid(ComboBox2.Text, 9, 2)) / 8)
             ShowPorts()
         End If
     End Sub
@@ -348,13 +346,13 @@ Friend Class Form1
                     ' bits low. Example: port 0 with bits 0 and 2 red gives 255 And Not 1 And Not
                     ' 4 = 250.
                     If RevLEDArray(PortNum, BitNum).ForeColor = System.Drawing.Color.Red Then
-                        PortArray(PortNum) = CType(PortArray(PortNum) And Not (Mask << BitNum), System.Byte)
+                        PortArray(PortNum) = PortArray(PortNum) And Not (Mask << BitNum)
                     End If
                 Next BitNum
             Else
                 For BitNum = 0 To 7
                     If LEDArray(PortNum - 4, BitNum).ForeColor = System.Drawing.Color.Red Then
-                        PortArray(PortNum) = CType(PortArray(PortNum) And Not (Mask << BitNum), System.Byte)
+                        PortArray(PortNum) = PortArray(PortNum) And Not (Mask << BitNum)
                     End If
                 Next BitNum
             End If
@@ -391,7 +389,6 @@ Friend Class Form1
         End If
 
         Dim SerialNum As String
-        SerialNum = New String(CChar(ControlChars.NullChar), 100)
         errMsg = New System.Text.StringBuilder(513)
         ' The selected serial number picks the board. The combo boxes must have been filled by Get
         ' Devices first.
@@ -460,7 +457,6 @@ Friend Class Form1
         End If
 
         Dim SerialNum As String
-        SerialNum = New String(CChar(ControlChars.NullChar), 100)
         errMsg = New System.Text.StringBuilder(513)
         SerialNum = ComboBox1.SelectedItem.ToString
 
@@ -519,7 +515,6 @@ Friend Class Form1
         End If
 
         Dim SerialNum As String
-        SerialNum = New String(CChar(ControlChars.NullChar), 100)
         errMsg = New System.Text.StringBuilder(513)
         SerialNum = ComboBox1.SelectedItem.ToString
 
@@ -558,7 +553,6 @@ Friend Class Form1
         Dim PortNum As Integer
         Dim SerialNum As String
         Dim OutputArray(7) As Byte
-        Dim Iaksval As Byte
         Dim MaxOutputPort As Integer
 
         OutputArray(0) = 255
@@ -575,7 +569,6 @@ Friend Class Form1
             Exit Sub
         End If
 
-        SerialNum = New String(CChar(ControlChars.NullChar), 100)
         errMsg = New System.Text.StringBuilder(513)
 
         SerialNum = ComboBox1.SelectedItem.ToString
@@ -589,9 +582,8 @@ Friend Class Form1
             GetOutputs(OutputArray)
 
             For PortNum = 0 To MaxOutputPort - 1
-                Iaksval = OutputArray(PortNum)
                 ' Output ports are written at the same +16 offset used when reading them back.
-                ret = RP_WritePort(hDIO, CType(PortNum + 16, Byte), Iaksval, errMsg)
+                ret = RP_WritePort(hDIO, CType(PortNum + 16, Byte), OutputArray(PortNum), errMsg)
 
                 If ret <> 0 Then
                     Text1.Text = errMsg.ToString
@@ -620,7 +612,6 @@ Friend Class Form1
         Dim PortNum As Integer
         Dim SerialNum As String
         Dim OutputArray(7) As Byte
-        Dim MaxOutputPort As Integer
         Dim PortsLP As Integer
         Dim PortsHP As Integer
 
@@ -639,7 +630,6 @@ Friend Class Form1
             Exit Sub
         End If
 
-        SerialNum = New String(CChar(ControlChars.NullChar), 100)
         errMsg = New System.Text.StringBuilder(513)
 
         SerialNum = ComboBox1.SelectedItem.ToString
@@ -647,8 +637,6 @@ Friend Class Form1
         ret = RP_OpenDIO(SerialNum, hDIO)
 
         If (ret = 0) Then
-
-            MaxOutputPort = Val(tbNumOutPorts.Text)
 
             GetOutputs(OutputArray)
 
@@ -691,7 +679,6 @@ Friend Class Form1
         Dim ret As Integer
         Dim PortNum As Integer
         Dim OutputArray(7) As Byte
-        Dim MaxOutputPort As Integer
         Dim PortsLP As Integer
         Dim PortsHP As Integer
         Dim SerialNum As String
@@ -711,11 +698,8 @@ Friend Class Form1
             Exit Sub
         End If
 
-        SerialNum = New String(CChar(ControlChars.NullChar), 100)
         errMsg = New System.Text.StringBuilder(513)
         SerialNum = ComboBox1.SelectedItem.ToString
-
-        MaxOutputPort = Val(tbNumOutPorts.Text)
 
         GetOutputs(OutputArray)
 
